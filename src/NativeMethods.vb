@@ -1,6 +1,6 @@
 Imports System.Runtime.InteropServices
 
-Friend Class Module1
+Friend Class NativeMethods
     ''' <summary>
     ''' Calls run native entry PSM_0 with stdcall; the empty body never executes.
     ''' </summary>
