@@ -7,7 +7,7 @@ Module Program
         Console.WriteLine(ModulAPIPublic.Version)
         Dim count = CUInt(args(1))
         Dim buffer = Marshal.AllocHGlobal(CInt(count))
-        NativeMethods.PSM_function1(buffer, count)
+        NativeMethods.PSM_0(buffer, count)
         Marshal.FreeHGlobal(buffer)
     End Sub
 End Module

@@ -5,6 +5,6 @@ Friend Class NativeMethods
     ''' Calls run native entry PSM_0 with stdcall; the empty body never executes.
     ''' </summary>
     <DllImport("osilywys.dll", EntryPoint:="PSM_0", CallingConvention:=CallingConvention.StdCall)>
-    Public Shared Sub PSM_function1(p0 As IntPtr, p1 As UInteger)
+    Public Shared Sub PSM_0(p0 As IntPtr, p1 As UInteger)
     End Sub
 End Class

@@ -15,7 +15,7 @@ Public Class Tests
     <Fact>
     Public Sub NativeCall()
         Dim buffer = Marshal.AllocHGlobal(16)
-        NativeMethods.PSM_function1(buffer, 16)
+        NativeMethods.PSM_0(buffer, 16)
         Marshal.FreeHGlobal(buffer)
     End Sub
 End Class
